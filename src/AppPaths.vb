@@ -1,0 +1,3 @@
+Module AppPaths
+    Public BasePath As String = "" & Application.StartupPath & "\"
+End Module

@@ -1,0 +1,24 @@
+Public NotInheritable Class CalendarColumn
+    Inherits DataGridViewColumn
+    Public Sub New()
+        MyBase.New(New CalendarCell())
+    End Sub
+
+    Public Overrides Property CellTemplate() As DataGridViewCell
+        Get
+            Return MyBase.CellTemplate
+        End Get
+        Set(ByVal value As DataGridViewCell)
+
+            If value IsNot Nothing AndAlso Not (value.GetType().IsAssignableFrom(GetType(CalendarCell))) Then
+
+                Throw New InvalidCastException("Must be a CalendarCell")
+
+            End If
+
+            MyBase.CellTemplate = value
+
+        End Set
+    End Property
+
+End Class

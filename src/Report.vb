@@ -1,0 +1,5 @@
+Partial Class Report
+    Partial Class PendingDataTable
+
+    End Class
+End Class

@@ -1,0 +1,91 @@
+Public NotInheritable Class SearchForm
+    Dim dvTasks As DataView
+
+    Public Sub New(ByVal dvTasks As DataView)
+        MyBase.New()
+        Me.InitializeComponent()
+        Me.dvTasks = dvTasks
+    End Sub
+
+    Public Function GetSelectedValue() As String
+        Return ResultsGrid.CurrentRow.Cells.Item(1).Value
+    End Function
+
+    Public SelectedRow As DataGridViewRow
+
+    Private Sub SearchForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        Try
+            ResultsGrid.DataSource = dvTasks
+            ColumnLabel.Text = ResultsGrid.Columns(1).Name
+            For Each col As DataGridViewColumn In ResultsGrid.Columns
+                If col.Name.ToUpper().EndsWith("") Then
+                    col.Visible = False
+                End If
+            Next
+            ShowFilterInput()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub SearchBox_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles SearchBox.KeyDown
+        If e.KeyValue = 40 Then
+            ResultsGrid.Focus()
+            SendKeys.Send("")
+        End If
+        If e.KeyValue = 13 Then
+            If ResultsGrid.SelectedRows.Count = 0 Then
+                MsgBox("", MsgBoxStyle.Information, "")
+            Else
+                Me.Hide()
+            End If
+        End If
+    End Sub
+
+    Private Sub SearchBox_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles SearchBox.TextChanged
+        If SearchBox.Text = String.Empty Then
+            dvTasks.RowFilter = String.Empty
+        ElseIf dvTasks.Table.Columns(ColumnLabel.Text).DataType.ToString() = "" Then
+            dvTasks.RowFilter = ColumnLabel.Text & "" & SearchBox.Text & ""
+        Else
+            dvTasks.RowFilter = ColumnLabel.Text & "" & CStr(Val(SearchBox.Text))
+        End If
+    End Sub
+
+    Private Sub ResultsGrid_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles ResultsGrid.KeyDown
+        If e.KeyValue = 13 Then
+            If ResultsGrid.SelectedRows.Count = 0 Then
+                MsgBox("", MsgBoxStyle.Information, "")
+            Else
+                SelectedRow = ResultsGrid.CurrentRow
+                Me.Hide()
+            End If
+        End If
+    End Sub
+
+    Private Sub ResultsGrid_ColumnHeaderMouseClick(ByVal sender As Object, ByVal e As DataGridViewCellMouseEventArgs) Handles ResultsGrid.ColumnHeaderMouseClick
+        If e.Button = MouseButtons.Right Then
+            ColumnLabel.Text = dvTasks.Table.Columns(e.ColumnIndex).ColumnName
+            ShowFilterInput()
+        End If
+    End Sub
+
+    Private Sub ShowFilterInput()
+        If dvTasks.Table.Columns(ColumnLabel.Text).DataType.ToString() = "" Then
+            SearchBox.Visible = False
+            DateFilter.Visible = True
+            DateFilter.Left = ColumnLabel.Width + ColumnLabel.Left + 10
+        Else
+            SearchBox.Visible = True
+            DateFilter.Visible = False
+            SearchBox.Left = ColumnLabel.Width + ColumnLabel.Left + 10
+        End If
+    End Sub
+
+    Private Sub DateFilter_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles DateFilter.ValueChanged
+        dvTasks.RowFilter = ColumnLabel.Text & "" & Format(DateFilter.Value, "") & ""
+    End Sub
+
+    Private Sub ClearLink_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles ClearLink.LinkClicked
+        dvTasks.RowFilter = String.Empty
+    End Sub
+End Class
