@@ -5,7 +5,8 @@ Public Class CalendarCell
         Me.Style.Format = "d"
     End Sub
     ''' <summary>
-    ''' The cast to CalendarEditingControl holds only because EditType returns that type.
+    ''' The editing control is the CalendarEditingControl that EditType names; under Mono the text
+    ''' box cell puts its own text box in its place, and the date is then typed as text.
     ''' </summary>
     Public Overrides Sub InitializeEditingControl(ByVal rowIndex As Integer, _
      ByVal initialFormattedValue As Object, _
@@ -16,10 +17,10 @@ Public Class CalendarCell
             dataGridViewCellStyle)
 
         'Get Existing Control
-        Dim oExistingControl As CalendarEditingControl = DataGridView.EditingControl
+        Dim oExistingControl As CalendarEditingControl = TryCast(DataGridView.EditingControl, CalendarEditingControl)
 
         'Set It's Value
-        oExistingControl.Value = IIf(IsDBNull(Me.Value), Today, Me.Value)
+        If oExistingControl IsNot Nothing Then oExistingControl.Value = IIf(IsDBNull(Me.Value), Today, Me.Value)
 
     End Sub
 

@@ -77,6 +77,23 @@ Partial Class CalendarEditingControl
         End Set
     End Property
 
+    Public ReadOnly Property EditingPanelCursor() As Cursor Implements IDataGridViewEditingControl.EditingPanelCursor
+        Get
+            Return MyBase.Cursor
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Delete and Back empty the cell and end the edit.
+    ''' </summary>
+    Private Sub CalendarEditingControl_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+        If e.KeyCode = Keys.Delete OrElse e.KeyCode = Keys.Back Then
+            Me.EditingControlDataGridView.CancelEdit()
+            Me.EditingControlDataGridView.EndEdit()
+            Me.EditingControlDataGridView.CurrentCell.Value = DBNull.Value
+        End If
+    End Sub
+
     Protected Overrides Sub OnValueChanged(ByVal eventargs As EventArgs)
         valueIsChanged = True
         Me.EditingControlDataGridView.NotifyCurrentCellDirty(True)

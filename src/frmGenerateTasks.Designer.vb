@@ -28,7 +28,7 @@ Partial Class frmGenerateTasks
         Me.Progress = New System.Windows.Forms.ProgressBar
         Me.ProgressLabel = New System.Windows.Forms.Label
         Me.AllCheckBox = New System.Windows.Forms.CheckBox
-        Me.ClientTextBox = New TrackDeadline.SelectionTextBox
+        Me.ClientTextBox = New TrackDeadline.LookupBox
         Me.SuspendLayout()
         '
         'FromDatePicker
@@ -141,6 +141,6 @@ Partial Class frmGenerateTasks
     Friend WithEvents GenerateButton As System.Windows.Forms.Button
     Friend WithEvents Progress As System.Windows.Forms.ProgressBar
     Friend WithEvents ProgressLabel As System.Windows.Forms.Label
-    Friend WithEvents ClientTextBox As TrackDeadline.SelectionTextBox
+    Friend WithEvents ClientTextBox As TrackDeadline.LookupBox
     Friend WithEvents AllCheckBox As System.Windows.Forms.CheckBox
 End Class

@@ -32,15 +32,15 @@ Partial Class frmTaskCompletion
         Me.TaskNameColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.IterationColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.TargetDate = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.CompletionDateColumn = New Global.CalendarColumn()
+        Me.CompletionDateColumn = New CalendarColumn()
         Me.Comments = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.HiddenIdColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DisplayTaskNameColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DisplayTargetDateColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.DisplayCompletionDateColumn = New Global.CalendarColumn()
+        Me.DisplayCompletionDateColumn = New CalendarColumn()
         Me.DisplayCommentsColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.ClientInput = New Global.LookupBox()
+        Me.ClientInput = New LookupBox()
         CType(Me.TasksGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -252,7 +252,7 @@ Partial Class frmTaskCompletion
 
     End Sub
     Friend WithEvents ClientLabel As System.Windows.Forms.Label
-    Friend WithEvents ClientInput As Global.LookupBox
+    Friend WithEvents ClientInput As LookupBox
     Friend WithEvents PendingRadio As System.Windows.Forms.RadioButton
     Friend WithEvents rdoCompleted As System.Windows.Forms.RadioButton
     Friend WithEvents TargetDatePicker As System.Windows.Forms.DateTimePicker
@@ -264,12 +264,12 @@ Partial Class frmTaskCompletion
     Friend WithEvents TaskNameColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents IterationColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents TargetDate As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents CompletionDateColumn As Global.CalendarColumn
+    Friend WithEvents CompletionDateColumn As CalendarColumn
     Friend WithEvents Comments As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents HiddenIdColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DisplayTaskNameColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DisplayTargetDateColumn As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents DisplayCompletionDateColumn As Global.CalendarColumn
+    Friend WithEvents DisplayCompletionDateColumn As CalendarColumn
     Friend WithEvents DisplayCommentsColumn As System.Windows.Forms.DataGridViewTextBoxColumn
 End Class

@@ -16,10 +16,11 @@ Public Class frmTaskCompletion
     Private Sub TasksGrid_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles TasksGrid.CellValueChanged
         Try
             ' Edits are saved only while a client is chosen. An empty completion date is sent as
-            ' today, and empty comments as an empty string.
+            ' today, and empty comments as an empty string. The list is refreshed once the edit has
+            ' ended: rebinding inside this event commits the same edit again, endlessly under Mono.
             If Me.ClientInput.GetSelectedId() <> 0 Then
                 _oAssignedTask.SaveByDate(1, CInt(Me.TasksGrid.Rows(e.RowIndex).Cells("Id").Value), CDate(IIf(IsDBNull(TasksGrid.Rows(e.RowIndex).Cells("CompletionDate").Value), Today, TasksGrid.Rows(e.RowIndex).Cells("CompletionDate").Value)), CStr(IIf(IsDBNull(TasksGrid.Rows(e.RowIndex).Cells("Comments").Value), String.Empty, TasksGrid.Rows(e.RowIndex).Cells("Comments").Value)))
-                Call showTask(sender, e)
+                Me.BeginInvoke(New EventHandler(AddressOf showTask), sender, e)
             End If
         Catch ex As Exception
             MsgBox(ex.Message, vbInformation)

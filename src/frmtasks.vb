@@ -36,7 +36,7 @@ Public Class frmTasks
         TasksListBox.DataSource = oTasksClass.GetItemsTable
         TasksListBox.DisplayMember = "TaskName"
         StaffComboBox.DataSource = oStaffClass.LoadTable()
-        StaffComboBox.DisplayMember = "StaffName"
+        StaffComboBox.DisplayMember = "Name"
         ' ValueMember "ID" makes SelectedValue the staff ID. That value is set from a task's
         ' StaffID and passed to SaveEntry.
         StaffComboBox.ValueMember = "ID"

@@ -29,8 +29,8 @@ Partial Class rptTaskDue
         Me.AllStaffCheck = New System.Windows.Forms.CheckBox
         Me.StaffLabel = New System.Windows.Forms.Label
         Me.GenerateButton = New System.Windows.Forms.Button
-        Me.StaffLookup = New SelectionTextBox
-        Me.ClientLookup = New SelectionTextBox
+        Me.StaffLookup = New LookupBox
+        Me.ClientLookup = New LookupBox
         Me.SuspendLayout()
         '
         'AllClientsCheck
@@ -162,13 +162,13 @@ Partial Class rptTaskDue
     End Sub
     Friend WithEvents AllClientsCheck As System.Windows.Forms.CheckBox
     Friend WithEvents ClientLabel As System.Windows.Forms.Label
-    Friend WithEvents ClientLookup As SelectionTextBox
+    Friend WithEvents ClientLookup As LookupBox
     Friend WithEvents ToDateLabel As System.Windows.Forms.Label
     Friend WithEvents ToDatePicker As System.Windows.Forms.DateTimePicker
     Friend WithEvents FromDateLabel As System.Windows.Forms.Label
     Friend WithEvents FromDatePicker As System.Windows.Forms.DateTimePicker
     Friend WithEvents AllStaffCheck As System.Windows.Forms.CheckBox
     Friend WithEvents StaffLabel As System.Windows.Forms.Label
-    Friend WithEvents StaffLookup As SelectionTextBox
+    Friend WithEvents StaffLookup As LookupBox
     Friend WithEvents GenerateButton As System.Windows.Forms.Button
 End Class

@@ -1,7 +1,7 @@
 Public Class rptTaskDue
 
 
-    Dim TaskDueIns As New ReportDataProvider
+    Dim TaskDueIns As New ReportQuery
     Public Sub New()
 
         ' This call is required by the Windows Form Designer.
