@@ -26,14 +26,14 @@ Namespace Global.System.Data.OleDb
 
         ''' <summary>
         ''' A database file that does not exist yet is created with the schema script of the same
-        ''' base name (.sql) from the program's folder.
+        ''' base name (.sql) from the program's folder, the AppDomain's base directory.
         ''' </summary>
         Public Sub Open()
             Dim isNew As Boolean = Not File.Exists(filePath)
             Inner.Open()
             If isNew Then
                 Dim baseName As String = filePath.Substring(filePath.LastIndexOfAny(New Char() {"/"c, "\"c}) + 1)
-                Dim script As String = Path.Combine(Application.StartupPath, Path.ChangeExtension(baseName, ".sql"))
+                Dim script As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, Path.ChangeExtension(baseName, ".sql"))
                 Using command As New SqliteCommand(File.ReadAllText(script), Inner)
                     command.ExecuteNonQuery()
                 End Using
