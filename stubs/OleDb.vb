@@ -6,8 +6,6 @@ Imports Mono.Data.Sqlite
 Namespace Global.System.Data.OleDb
 
     Public NotInheritable Class OleDbConnection
-        Implements IDisposable
-
         Friend ReadOnly Inner As SqliteConnection
         Private ReadOnly filePath As String
 
@@ -42,10 +40,6 @@ Namespace Global.System.Data.OleDb
 
         Public Sub Close()
             Inner.Close()
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Inner.Dispose()
         End Sub
     End Class
 
