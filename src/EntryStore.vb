@@ -63,13 +63,16 @@ Public NotInheritable Class EntryStore
                     StringResolver.GetString(-538490925) & intIdPeriod & _
                     StringResolver.GetString(-538490925) & intStartNumberOccurence & _
                     StringResolver.GetString(-538490925) & intIdModele & _
-                    StringResolver.GetString(-538490917) & dtmStartDateAcc.ToShortDateString & _
+                    StringResolver.GetString(-538490917) & dtmStartDateAcc.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & _
                     StringResolver.GetString(-538490912)
 
                 objCommand = New OleDbCommand(strSql, objConnect)
                 objCommand.Connection.Open()
-                objCommand.ExecuteNonQuery()
-                objConnect.Close()
+                Try
+                    objCommand.ExecuteNonQuery()
+                Finally
+                    objConnect.Close()
+                End Try
 
                 SaveEntry = True
 
@@ -83,14 +86,17 @@ Public NotInheritable Class EntryStore
                     StringResolver.GetString(-538490270) & intIdPeriod & _
                     StringResolver.GetString(-538490256) & intStartNumberOccurence & _
                     StringResolver.GetString(-538490354) & intIdModele & _
-                    StringResolver.GetString(-538490340) & dtmStartDateAcc.ToShortDateString & _
+                    StringResolver.GetString(-538490340) & dtmStartDateAcc.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & _
                     StringResolver.GetString(-538491028) & intIdTache
 
 
                 objCommand = New OleDbCommand(strSql, objConnect)
                 objCommand.Connection.Open()
-                objCommand.ExecuteNonQuery()
-                objConnect.Close()
+                Try
+                    objCommand.ExecuteNonQuery()
+                Finally
+                    objConnect.Close()
+                End Try
 
                 SaveEntry = True
 
@@ -105,8 +111,11 @@ Public NotInheritable Class EntryStore
                 objCommand = New OleDbCommand(strSql, objConnect)
 
                 objConnect.Open()
-                objCommand.ExecuteNonQuery()
-                objConnect.Close()
+                Try
+                    objCommand.ExecuteNonQuery()
+                Finally
+                    objConnect.Close()
+                End Try
 
                 SaveEntry = True
             End If

@@ -82,8 +82,11 @@ Public NotInheritable Class RecordStore
 
                 objCommand = New OleDbCommand(strSql, objConnect)
                 objCommand.Connection.Open()
-                objCommand.ExecuteNonQuery()
-                objConnect.Close()
+                Try
+                    objCommand.ExecuteNonQuery()
+                Finally
+                    objConnect.Close()
+                End Try
 
                 SaveRecord = True
 
@@ -106,8 +109,11 @@ Public NotInheritable Class RecordStore
 
                 objCommand = New OleDbCommand(strSql, objConnect)
                 objCommand.Connection.Open()
-                objCommand.ExecuteNonQuery()
-                objConnect.Close()
+                Try
+                    objCommand.ExecuteNonQuery()
+                Finally
+                    objConnect.Close()
+                End Try
 
                 SaveRecord = True
 
@@ -122,8 +128,11 @@ Public NotInheritable Class RecordStore
                 objCommand = New OleDbCommand(strSql, objConnect)
 
                 objConnect.Open()
-                objCommand.ExecuteNonQuery()
-                objConnect.Close()
+                Try
+                    objCommand.ExecuteNonQuery()
+                Finally
+                    objConnect.Close()
+                End Try
 
                 SaveRecord = True
             End If

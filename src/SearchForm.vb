@@ -24,6 +24,7 @@ Public NotInheritable Class SearchForm
             Next
             ShowFilterInput()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Information)
         End Try
     End Sub
 
@@ -45,7 +46,7 @@ Public NotInheritable Class SearchForm
         If SearchBox.Text = String.Empty Then
             dvTasks.RowFilter = String.Empty
         ElseIf dvTasks.Table.Columns(ColumnLabel.Text).DataType.ToString() = "" Then
-            dvTasks.RowFilter = ColumnLabel.Text & "" & SearchBox.Text & ""
+            dvTasks.RowFilter = ColumnLabel.Text & "" & SearchBox.Text.Replace("'", "''") & ""
         Else
             dvTasks.RowFilter = ColumnLabel.Text & "" & CStr(Val(SearchBox.Text))
         End If

@@ -123,7 +123,7 @@ Public NotInheritable Class SlotScheduler
             StringResolver.GetString(-538492760) & _
             intIdTask & _
             StringResolver.GetString(-538492835) & _
-            dtmToVerify.ToShortDateString & _
+            dtmToVerify.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & _
             StringResolver.GetString(-538481111)
 
         objConnect = New OleDbConnection(AppPaths.BasePath)
@@ -161,13 +161,16 @@ Public NotInheritable Class SlotScheduler
                     StringResolver.GetString(-538490925) & _
                         intIdPeriod & _
                     StringResolver.GetString(-538490917) & _
-                        ComputeNextOccurrence(dtmStartDateAcc, intIdTaskType).ToShortDateString & _
+                        ComputeNextOccurrence(dtmStartDateAcc, intIdTaskType).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & _
                     StringResolver.GetString(-538490912)
 
                 objCommand = New OleDbCommand(strSql, objConnect)
                 objCommand.Connection.Open()
-                objCommand.ExecuteNonQuery()
-                objConnect.Close()
+                Try
+                    objCommand.ExecuteNonQuery()
+                Finally
+                    objConnect.Close()
+                End Try
 
                 SaveScheduleChange = True
 
@@ -188,14 +191,17 @@ Public NotInheritable Class SlotScheduler
                     StringResolver.GetString(-538490957) & _
                         intIdPeriod & _
                     StringResolver.GetString(-538491056) & _
-                        dtmNewStartDate.ToShortDateString & _
+                        dtmNewStartDate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & _
                     StringResolver.GetString(-538491028) & _
                         intIdTask
 
                 objCommand = New OleDbCommand(strSql, objConnect)
                 objCommand.Connection.Open()
-                objCommand.ExecuteNonQuery()
-                objConnect.Close()
+                Try
+                    objCommand.ExecuteNonQuery()
+                Finally
+                    objConnect.Close()
+                End Try
 
                 SaveScheduleChange = True
 
@@ -209,8 +215,11 @@ Public NotInheritable Class SlotScheduler
 
                 objCommand = New OleDbCommand(strSql, objConnect)
                 objConnect.Open()
-                objCommand.ExecuteNonQuery()
-                objConnect.Close()
+                Try
+                    objCommand.ExecuteNonQuery()
+                Finally
+                    objConnect.Close()
+                End Try
 
                 SaveScheduleChange = True
             End If
@@ -255,6 +264,7 @@ Public NotInheritable Class SlotScheduler
                                     rowTaskInfo.Item(StringResolver.GetString(-538492457)) Then
 
                         dtmBeginTask = dtmStartDateAcc.AddDays(I)
+                        Exit For
                     End If
 
                 Next
@@ -436,13 +446,16 @@ Public NotInheritable Class SlotScheduler
                     StringResolver.GetString(-538491111) & _
                         intIdTask & _
                     StringResolver.GetString(-538490917) & _
-                        dtmDate.ToShortDateString & _
+                        dtmDate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & _
                     StringResolver.GetString(-538490912)
 
                 objCommand = New OleDbCommand(strSql, objConnect)
                 objCommand.Connection.Open()
-                objCommand.ExecuteNonQuery()
-                objConnect.Close()
+                Try
+                    objCommand.ExecuteNonQuery()
+                Finally
+                    objConnect.Close()
+                End Try
             End If
         Catch ex As Exception
             Throw ex

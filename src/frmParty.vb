@@ -134,7 +134,8 @@ Public Class frmParty
 
     Private Sub lstParty_Change(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PartyList.SelectedIndexChanged
         ' Items are read through a late-bound indexer by column name, so each list item must
-        ' expose these columns.
+        ' expose these columns. An emptied list has no item to show.
+        If PartyList.SelectedItem Is Nothing Then Exit Sub
         FirstNameBox.Text = PartyList.SelectedItem("FirstName")
         LastNameBox.Text = PartyList.SelectedItem("LastName")
         AddressBox.Text = PartyList.SelectedItem("Address")
@@ -148,6 +149,7 @@ Public Class frmParty
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         LoadTextBox()
+        lstParty_Change(sender, e)
     End Sub
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditButton.Click

@@ -410,7 +410,7 @@ Partial Class frmTasks
         Me.SemiMonDay1TextBox.Location = New System.Drawing.Point(120, 63)
         Me.SemiMonDay1TextBox.Name = "SemiMonDay1TextBox"
         Me.SemiMonDay1TextBox.Size = New System.Drawing.Size(45, 20)
-        Me.SemiMonDay1TextBox.TabIndex = 3
+        Me.SemiMonDay1TextBox.TabIndex = 2
         '
         'SemiMonDay1Label
         '
@@ -418,7 +418,7 @@ Partial Class frmTasks
         Me.SemiMonDay1Label.Location = New System.Drawing.Point(70, 100)
         Me.SemiMonDay1Label.Name = "SemiMonDay1Label"
         Me.SemiMonDay1Label.Size = New System.Drawing.Size(35, 13)
-        Me.SemiMonDay1Label.TabIndex = 2
+        Me.SemiMonDay1Label.TabIndex = 3
         Me.SemiMonDay1Label.Text = "&Day 2"
         '
         'SemiMonDay2Label
@@ -560,7 +560,7 @@ Partial Class frmTasks
         Me.AnnualMonthLabel.Location = New System.Drawing.Point(126, 59)
         Me.AnnualMonthLabel.Name = "AnnualMonthLabel"
         Me.AnnualMonthLabel.Size = New System.Drawing.Size(38, 13)
-        Me.AnnualMonthLabel.TabIndex = 13
+        Me.AnnualMonthLabel.TabIndex = 15
         Me.AnnualMonthLabel.Text = "&Month"
         '
         'AnnualLabel

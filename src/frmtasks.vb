@@ -49,6 +49,7 @@ Public Class frmTasks
         '****************************************************
         'FORMATS THE CONTROLS TO DISPLAY THE CURRENT RECORD
         '****************************************************
+        If TasksListBox.SelectedItem Is Nothing Then Exit Sub
         TaskNameTextBox.Text = TasksListBox.SelectedItem("TaskName")
         '****************************************************
         'TAB CONTROLL SHOULD GO IN THE RIGHT TAB
@@ -199,9 +200,9 @@ Public Class frmTasks
     'CANCEL CHANGES TO A TASK
     '***********************************************************
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
-        ' Only returns to browse mode. The fields keep what was typed until another task is
-        ' selected.
+        ' Returns to browse mode and shows the selected task again.
         EnableControls()
+        lstTasksIndexChanged(sender, e)
     End Sub
 
     '***********************************************************

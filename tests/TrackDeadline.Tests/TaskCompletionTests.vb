@@ -30,8 +30,11 @@ Public Class TaskCompletionTests
         form.RefreshButton.PerformClick()
         Assert.Equal({"VAT return", "Payroll"}, Listed(form))
 
-        form.TasksGrid.Rows(0).Cells("Comments").Value = "filed"
-        Application.DoEvents()
+        ' Typed in the grid's editor, as a user does: the save and the refresh show no error box.
+        form.TasksGrid.CurrentCell = form.TasksGrid.Rows(0).Cells("Comments")
+        form.TasksGrid.BeginEdit(True)
+        form.TasksGrid.EditingControl.Text = "filed"
+        Assert.Empty(Ui.Answer(Sub() form.TasksGrid.EndEdit(), DialogResult.OK))
         Dim saved As DataRow = New DateReportRepository().LoadByDate(3, 1, New Date(2026, 12, 10)).Rows(0)
         Assert.Equal("VAT return", saved("TaskName"))
         ' A comment on a pending row completes it today, as the form sends an empty date as today.
