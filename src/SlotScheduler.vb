@@ -4,15 +4,15 @@ Public NotInheritable Class SlotScheduler
     ''' -----------------------------------------------------------------------------
     ''' <summary>
     ''' Retrieves the task(s)
-    ''' associated with the current task.
+    ''' assigned to a client.
     ''' </summary>
-    ''' <param name="intTaskId">The current task ID.</param>
-    ''' <returns>A <c>DataTable</c> of associated tasks.</returns>
+    ''' <param name="intClientId">The client ID.</param>
+    ''' <returns>A <c>DataTable</c> of assigned tasks.</returns>
     ''' -----------------------------------------------------------------------------
-    Public Function GetEntriesById(ByVal intTaskId As Integer) As DataTable
+    Public Function GetEntriesById(ByVal intClientId As Integer) As DataTable
         Dim objDAdapter As OleDbDataAdapter
         Dim objDS As DataSet = New DataSet
-        Dim strSql As String = StringResolver.GetString(-538492608) & intTaskId
+        Dim strSql As String = StringResolver.GetString(-538492608) & intClientId
         Dim objConnect As New OleDbConnection(AppPaths.BasePath)
 
         objDAdapter = New OleDbDataAdapter(strSql, objConnect)
@@ -25,19 +25,19 @@ Public NotInheritable Class SlotScheduler
     ''' -----------------------------------------------------------------------------
     ''' <summary>
     ''' Retrieves the task(s)
-    ''' by task type.
+    ''' assigned to a client, or to every client.
     ''' </summary>
-    ''' <param name="intTaskType">Task type.</param>
+    ''' <param name="intClientId">The client ID, or 0 for every client.</param>
     ''' <returns>A <c>DataTable</c> of tasks.</returns>
     ''' -----------------------------------------------------------------------------
-    Public Function GetEntriesByMode(ByVal intTaskType As Integer) As DataTable
+    Public Function GetEntriesByMode(ByVal intClientId As Integer) As DataTable
         Dim objDAdapter As OleDbDataAdapter
         Dim objDS As DataSet = New DataSet
         Dim strSql As String = _
             StringResolver.GetString(-538492668) & _
-            IIf(intTaskType = 0, StringResolver.GetString(-538492638), _
+            IIf(intClientId = 0, StringResolver.GetString(-538492638), _
                                  StringResolver.GetString(-538492629)) & _
-                                 intTaskType
+                                 intClientId
 
         Dim objConnect As New OleDbConnection(AppPaths.BasePath)
 
@@ -74,15 +74,15 @@ Public NotInheritable Class SlotScheduler
 
     ''' -----------------------------------------------------------------------------
     ''' <summary>
-    ''' Verifies that the given value
-    ''' is in the taskbar for a given
-    ''' day.
+    ''' Verifies whether the task
+    ''' is already assigned
+    ''' to the client.
     ''' </summary>
     ''' <param name="intIdTask">Task ID.</param>
-    ''' <param name="intToVerify">Value checked.</param>
+    ''' <param name="intClientId">Client ID.</param>
     ''' <returns>A <c>Boolean</c> value.</returns>
     ''' -----------------------------------------------------------------------------
-    Private Function IsTachPreAajoute(ByVal intIdTask As Integer, ByVal intToVerify As Integer) _
+    Private Function IsTaskAlreadyAdded(ByVal intIdTask As Integer, ByVal intClientId As Integer) _
                                     As Boolean
         Dim objConnect As OleDbConnection
         Dim objDAdapter As OleDbDataAdapter
@@ -91,7 +91,7 @@ Public NotInheritable Class SlotScheduler
             StringResolver.GetString(-538492682) & _
             intIdTask & _
             StringResolver.GetString(-538492769) & _
-            intToVerify
+            intClientId
 
         objConnect = New OleDbConnection(AppPaths.BasePath)
         objDAdapter = New OleDbDataAdapter(strSql, objConnect)
@@ -100,20 +100,20 @@ Public NotInheritable Class SlotScheduler
         objDAdapter.Dispose()
         objConnect.Close()
 
-        IsTachPreAajoute = objDS.Tables(0).Rows.Count > 0
+        IsTaskAlreadyAdded = objDS.Tables(0).Rows.Count > 0
     End Function
 
     ''' -----------------------------------------------------------------------------
     ''' <summary>
-    ''' Verifies that the given value
-    ''' is in the taskbar for a given
-    ''' day.
+    ''' Verifies whether the task
+    ''' is already added for
+    ''' the given day.
     ''' </summary>
     ''' <param name="intIdTask">Task ID.</param>
-    ''' <param name="dtmToVerify">Value checked.</param>
+    ''' <param name="dtmToVerify">Day checked.</param>
     ''' <returns>A <c>Boolean</c> value.</returns>
     ''' -----------------------------------------------------------------------------
-    Private Function IsTachPreAajoute(ByVal intIdTask As Integer, _
+    Private Function IsTaskAlreadyAdded(ByVal intIdTask As Integer, _
                                       ByVal dtmToVerify As Date) As Boolean
 
         Dim objConnect As OleDbConnection
@@ -133,35 +133,34 @@ Public NotInheritable Class SlotScheduler
         objDAdapter.Dispose()
         objConnect.Close()
 
-        IsTachPreAajoute = objDS.Tables(0).Rows.Count > 0
+        IsTaskAlreadyAdded = objDS.Tables(0).Rows.Count > 0
     End Function
 
     Public Function SaveScheduleChange(ByVal bytAddMod As Byte, _
-                                       ByVal intIdTask As Integer, _
-                                       ByVal intIdTaskType As Integer, _
-                                       ByVal intDayNumber As Integer, _
-                                       ByVal intIdPeriod As Integer, _
+                                       ByVal intAssignmentId As Integer, _
+                                       ByVal intTaskId As Integer, _
+                                       ByVal intClientId As Integer, _
+                                       ByVal intStaffId As Integer, _
                                        ByVal dtmStartDateAcc As Date) As Boolean
         Try
 
             If bytAddMod = 1 Then
-                If IsTachPreAajoute(intIdTaskType, intDayNumber) Then
+                If IsTaskAlreadyAdded(intTaskId, intClientId) Then
                     Throw New ApplicationException(StringResolver.GetString(-538492811))
 
                 End If
 
-                Dim objDS As DataSet = New DataSet
                 Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.BasePath)
                 Dim objCommand As OleDbCommand
                 Dim strSql As String = _
                     StringResolver.GetString(-538492905) & _
-                        intIdTaskType & _
+                        intTaskId & _
                     StringResolver.GetString(-538490925) & _
-                        intDayNumber & _
+                        intClientId & _
                     StringResolver.GetString(-538490925) & _
-                        intIdPeriod & _
+                        intStaffId & _
                     StringResolver.GetString(-538490917) & _
-                        ComputeNextOccurrence(dtmStartDateAcc, intIdTaskType).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & _
+                        ComputeNextOccurrence(dtmStartDateAcc, intTaskId).ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & _
                     StringResolver.GetString(-538490912)
 
                 objCommand = New OleDbCommand(strSql, objConnect)
@@ -175,7 +174,7 @@ Public NotInheritable Class SlotScheduler
                 SaveScheduleChange = True
 
             ElseIf bytAddMod = 2 Then
-                Dim dtmNewStartDate = ComputeNextOccurrence(dtmStartDateAcc, intIdTaskType)
+                Dim dtmNewStartDate = ComputeNextOccurrence(dtmStartDateAcc, intTaskId)
 
 
                 If Not _
@@ -184,16 +183,15 @@ Public NotInheritable Class SlotScheduler
                     MsgBox(StringResolver.GetString(-538490903), MsgBoxStyle.Information)
                 End If
 
-                Dim objDS As DataSet = New DataSet
                 Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.BasePath)
                 Dim objCommand As OleDbCommand
                 Dim strSql As String = _
                     StringResolver.GetString(-538490957) & _
-                        intIdPeriod & _
+                        intStaffId & _
                     StringResolver.GetString(-538491056) & _
                         dtmNewStartDate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & _
                     StringResolver.GetString(-538491028) & _
-                        intIdTask
+                        intAssignmentId
 
                 objCommand = New OleDbCommand(strSql, objConnect)
                 objCommand.Connection.Open()
@@ -206,12 +204,11 @@ Public NotInheritable Class SlotScheduler
                 SaveScheduleChange = True
 
             ElseIf bytAddMod = 3 Then
-                Dim objDS As DataSet = New DataSet
                 Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.BasePath)
-                Dim objCommand As OleDbCommand = New OleDbCommand
+                Dim objCommand As OleDbCommand
                 Dim strSql As String = _
                     StringResolver.GetString(-538491014) & _
-                        intIdTask
+                        intAssignmentId
 
                 objCommand = New OleDbCommand(strSql, objConnect)
                 objConnect.Open()
@@ -326,20 +323,20 @@ Public NotInheritable Class SlotScheduler
     ''' <param name="intIdTask">Task ID.</param>
     ''' <param name="intIdTaskType">The type of task.</param>
     ''' <param name="dtmStartDateAcc">Date on which the calculation is made.</param>
-    ''' <param name="dtmDateSave">Start date of the suite.</param>
-    ''' <param name="dtmDate">End date of the tasks.</param>
+    ''' <param name="dtmFromDate">First day of the range.</param>
+    ''' <param name="dtmToDate">Last day of the range.</param>
     ''' -----------------------------------------------------------------------------
     Public Sub GenerateOccurrences(ByVal intIdTask As Integer, _
                                    ByVal intIdTaskType As Integer, _
                                    ByVal dtmStartDateAcc As Date, _
-                                   ByVal dtmDateSave As Date, _
-                                   ByVal dtmDate As Date)
+                                   ByVal dtmFromDate As Date, _
+                                   ByVal dtmToDate As Date)
 
         Try
-            dtmDateSave = ComputeNextOccurrence(dtmDateSave, intIdTaskType)
+            dtmFromDate = ComputeNextOccurrence(dtmFromDate, intIdTaskType)
 
-            If dtmStartDateAcc > dtmDateSave Then
-                dtmDateSave = dtmStartDateAcc
+            If dtmStartDateAcc > dtmFromDate Then
+                dtmFromDate = dtmStartDateAcc
             End If
 
             Dim rowTaskInfo As DataRow = GetTaskInfoById(intIdTaskType)
@@ -348,16 +345,16 @@ Public NotInheritable Class SlotScheduler
                 Case 1
                     Dim dtmIncrement As Date
 
-                    dtmIncrement = dtmDateSave
-                    While dtmIncrement <= dtmDate
+                    dtmIncrement = dtmFromDate
+                    While dtmIncrement <= dtmToDate
                         AddTask(intIdTask, dtmIncrement)
                         dtmIncrement = dtmIncrement.AddDays(7)
                     End While
                 Case 2
                     Dim dtmIncrement As Date
 
-                    dtmIncrement = dtmDateSave
-                    While dtmIncrement <= dtmDate
+                    dtmIncrement = dtmFromDate
+                    While dtmIncrement <= dtmToDate
                         AddTask(intIdTask, dtmIncrement)
                         dtmIncrement = dtmIncrement.AddDays(14)
                     End While
@@ -366,24 +363,24 @@ Public NotInheritable Class SlotScheduler
                     Dim dtmFirstDate As Date
                     Dim intAddMonth As Integer
 
-                    dtmFirstDate = DateSerial(dtmDateSave.Year, dtmDateSave.Month, _
+                    dtmFirstDate = DateSerial(dtmFromDate.Year, dtmFromDate.Month, _
                                               rowTaskInfo.Item(StringResolver.GetString(-538492476)))
                     dtmIncrement = dtmFirstDate
 
                     intAddMonth = 1
-                    While dtmIncrement <= dtmDate
+                    While dtmIncrement <= dtmToDate
                         AddTask(intIdTask, dtmIncrement)
                         dtmIncrement = dtmFirstDate.AddMonths(intAddMonth)
                         intAddMonth += 1
                     End While
 
                     intAddMonth = 1
-                    dtmFirstDate = DateSerial(dtmDateSave.Year, dtmDateSave.Month, _
+                    dtmFirstDate = DateSerial(dtmFromDate.Year, dtmFromDate.Month, _
                                               rowTaskInfo.Item(StringResolver.GetString(-538492457)))
                     dtmIncrement = dtmFirstDate
 
 
-                    While dtmIncrement <= dtmDate
+                    While dtmIncrement <= dtmToDate
                         AddTask(intIdTask, dtmIncrement)
                         dtmIncrement = dtmFirstDate.AddMonths(intAddMonth)
                         intAddMonth += 1
@@ -392,37 +389,37 @@ Public NotInheritable Class SlotScheduler
                     Dim dtmIncrement As Date
                     Dim intAddMonth As Integer
 
-                    dtmIncrement = dtmDateSave
+                    dtmIncrement = dtmFromDate
 
                     intAddMonth = 1
-                    While dtmIncrement <= dtmDate
+                    While dtmIncrement <= dtmToDate
 
                         AddTask(intIdTask, dtmIncrement)
-                        dtmIncrement = dtmDateSave.AddMonths(intAddMonth)
+                        dtmIncrement = dtmFromDate.AddMonths(intAddMonth)
                         intAddMonth += 1
                     End While
                 Case 5
                     Dim dtmIncrement As Date
                     Dim intAddMonth As Integer
 
-                    dtmIncrement = dtmDateSave
+                    dtmIncrement = dtmFromDate
 
                     intAddMonth = 3
-                    While dtmIncrement <= dtmDate
+                    While dtmIncrement <= dtmToDate
 
                         AddTask(intIdTask, dtmIncrement)
-                        dtmIncrement = dtmDateSave.AddMonths(intAddMonth)
+                        dtmIncrement = dtmFromDate.AddMonths(intAddMonth)
                         intAddMonth += 3
                     End While
                 Case 6
-                    For I As Integer = dtmDateSave.Year To dtmDate.Year
+                    For I As Integer = dtmFromDate.Year To dtmToDate.Year
                         AddTask(intIdTask, _
                                 DateSerial(I, rowTaskInfo.Item(StringResolver.GetString(-538492457)) + _
                                 1, _
                                 rowTaskInfo.Item(StringResolver.GetString(-538492476))))
                     Next
                 Case 7
-                    AddTask(intIdTask, dtmDateSave)
+                    AddTask(intIdTask, dtmFromDate)
             End Select
         Catch ex As Exception
             Throw ex
@@ -438,8 +435,7 @@ Public NotInheritable Class SlotScheduler
     ''' -----------------------------------------------------------------------------
     Private Sub AddTask(ByVal intIdTask As Integer, ByVal dtmDate As Date)
         Try
-            If Not IsTachPreAajoute(intIdTask, dtmDate) Then
-                Dim objDS As DataSet = New DataSet
+            If Not IsTaskAlreadyAdded(intIdTask, dtmDate) Then
                 Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.BasePath)
                 Dim objCommand As OleDbCommand
                 Dim strSql As String = _
