@@ -14,10 +14,10 @@ Public NotInheritable Class EntryStore
         GetItemsTable = objDS.Tables(0)
     End Function
 
-    Public Function HasNoRows(ByVal intIdTache As Integer) As Boolean
+    Public Function HasNoRows(ByVal intTaskId As Integer) As Boolean
         Dim objDAdapter As OleDbDataAdapter
         Dim objDS As DataSet = New DataSet
-        Dim strSql As String = StringResolver.GetString(-538490098) & intIdTache
+        Dim strSql As String = StringResolver.GetString(-538490098) & intTaskId
         Dim objConnect As New OleDbConnection(AppPaths.BasePath)
 
         objDAdapter = New OleDbDataAdapter(strSql, objConnect)
@@ -42,28 +42,27 @@ Public NotInheritable Class EntryStore
 
     Public Function SaveEntry( _
                                ByVal bytAddMod As Byte, _
-                               ByVal intIdTache As Integer, _
+                               ByVal intTaskId As Integer, _
                                ByVal strName As String, _
-                               ByVal intDayNumber As Integer, _
-                               ByVal intIdPeriod As Integer, _
-                               ByVal intStartNumberOccurence As Integer, _
-                               ByVal intIdModele As Integer, _
-                               ByVal dtmStartDateAcc As Date) As Boolean
+                               ByVal intStaffId As Integer, _
+                               ByVal intDeadlineType As Integer, _
+                               ByVal intWeekday As Integer, _
+                               ByVal intSemiMonthDay2 As Integer, _
+                               ByVal dtmOneTimeDate As Date) As Boolean
         Try
 
             If bytAddMod = 1 Then
 
 
-                Dim objDS As DataSet = New DataSet
                 Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.BasePath)
                 Dim objCommand As OleDbCommand
                 Dim strSql As String = _
                     StringResolver.GetString(-538490167) & strName & _
-                    StringResolver.GetString(-538490207) & intDayNumber & _
-                    StringResolver.GetString(-538490925) & intIdPeriod & _
-                    StringResolver.GetString(-538490925) & intStartNumberOccurence & _
-                    StringResolver.GetString(-538490925) & intIdModele & _
-                    StringResolver.GetString(-538490917) & dtmStartDateAcc.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & _
+                    StringResolver.GetString(-538490207) & intStaffId & _
+                    StringResolver.GetString(-538490925) & intDeadlineType & _
+                    StringResolver.GetString(-538490925) & intWeekday & _
+                    StringResolver.GetString(-538490925) & intSemiMonthDay2 & _
+                    StringResolver.GetString(-538490917) & dtmOneTimeDate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & _
                     StringResolver.GetString(-538490912)
 
                 objCommand = New OleDbCommand(strSql, objConnect)
@@ -77,17 +76,16 @@ Public NotInheritable Class EntryStore
                 SaveEntry = True
 
             ElseIf bytAddMod = 2 Then
-                Dim objDS As DataSet = New DataSet
                 Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.BasePath)
                 Dim objCommand As OleDbCommand
                 Dim strSql As String = _
                     StringResolver.GetString(-538490186) & strName & _
-                    StringResolver.GetString(-538490284) & intDayNumber & _
-                    StringResolver.GetString(-538490270) & intIdPeriod & _
-                    StringResolver.GetString(-538490256) & intStartNumberOccurence & _
-                    StringResolver.GetString(-538490354) & intIdModele & _
-                    StringResolver.GetString(-538490340) & dtmStartDateAcc.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & _
-                    StringResolver.GetString(-538491028) & intIdTache
+                    StringResolver.GetString(-538490284) & intStaffId & _
+                    StringResolver.GetString(-538490270) & intDeadlineType & _
+                    StringResolver.GetString(-538490256) & intWeekday & _
+                    StringResolver.GetString(-538490354) & intSemiMonthDay2 & _
+                    StringResolver.GetString(-538490340) & dtmOneTimeDate.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & _
+                    StringResolver.GetString(-538491028) & intTaskId
 
 
                 objCommand = New OleDbCommand(strSql, objConnect)
@@ -101,12 +99,11 @@ Public NotInheritable Class EntryStore
                 SaveEntry = True
 
             ElseIf bytAddMod = 3 Then
-                Dim objDS As DataSet = New DataSet
                 Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.BasePath)
-                Dim objCommand As OleDbCommand = New OleDbCommand
+                Dim objCommand As OleDbCommand
                 Dim strSql As String = _
                     StringResolver.GetString(-538490328) & _
-                    intIdTache
+                    intTaskId
 
                 objCommand = New OleDbCommand(strSql, objConnect)
 

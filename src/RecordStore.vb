@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 Public NotInheritable Class RecordStore
     ''' -----------------------------------------------------------------------------
     ''' <summary>
-    ''' Retrieves all task types.
+    ''' Retrieves all clients.
     ''' </summary>
     ''' <returns>A <c>DataTable</c>.</returns>
     ''' -----------------------------------------------------------------------------
@@ -42,42 +42,41 @@ Public NotInheritable Class RecordStore
 
     ''' -----------------------------------------------------------------------------
     ''' <summary>
-    ''' Updates the database table TaskType.
+    ''' Updates the table of clients.
     ''' </summary>
     ''' <param name="bytAddMod">Determines if we add 
     ''' or delete - 1 = addition, 2 = modification, 3 = delete.</param>
-    ''' <param name="intIdPeriode">The ID of the row to modify or delete.</param>
+    ''' <param name="intPartyId">The ID of the row to modify or delete.</param>
     ''' <returns>A <c>Boolean</c> value.</returns>
     ''' -----------------------------------------------------------------------------
     Public Function SaveRecord( _
                                ByVal bytAddMod As Byte, _
-                               ByVal intIdPeriode As Integer, _
-                               ByVal strValue1 As String, _
-                               ByVal strValue2 As String, _
-                               ByVal strValue3 As String, _
-                               ByVal strValue4 As String, _
-                               ByVal strValue5 As String, _
-                               ByVal strValue6 As String, _
-                               ByVal strValue7 As String, _
-                               ByVal strValue8 As String, _
-                               ByVal strValue9 As String) As Boolean
+                               ByVal intPartyId As Integer, _
+                               ByVal strFirstName As String, _
+                               ByVal strLastName As String, _
+                               ByVal strAddress As String, _
+                               ByVal strCity As String, _
+                               ByVal strPinCode As String, _
+                               ByVal strState As String, _
+                               ByVal strPhoneNo As String, _
+                               ByVal strEmail As String, _
+                               ByVal strNotes As String) As Boolean
         Try
             If bytAddMod = 1 Then
 
 
-                Dim objDS As DataSet = New DataSet
                 Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.BasePath)
                 Dim objCommand As OleDbCommand
                 Dim strSql As String = _
-                    StringResolver.GetString(-538491305) & strValue1 & _
-                    StringResolver.GetString(-538491337) & strValue2 & _
-                    StringResolver.GetString(-538491337) & strValue3 & _
-                    StringResolver.GetString(-538491337) & strValue4 & _
-                    StringResolver.GetString(-538491337) & strValue5 & _
-                    StringResolver.GetString(-538491337) & strValue6 & _
-                    StringResolver.GetString(-538491337) & strValue7 & _
-                    StringResolver.GetString(-538491337) & strValue8 & _
-                    StringResolver.GetString(-538491337) & strValue9 & _
+                    StringResolver.GetString(-538491305) & strFirstName & _
+                    StringResolver.GetString(-538491337) & strLastName & _
+                    StringResolver.GetString(-538491337) & strAddress & _
+                    StringResolver.GetString(-538491337) & strCity & _
+                    StringResolver.GetString(-538491337) & strPinCode & _
+                    StringResolver.GetString(-538491337) & strState & _
+                    StringResolver.GetString(-538491337) & strPhoneNo & _
+                    StringResolver.GetString(-538491337) & strEmail & _
+                    StringResolver.GetString(-538491337) & strNotes & _
                     StringResolver.GetString(-538491331)
 
                 objCommand = New OleDbCommand(strSql, objConnect)
@@ -91,20 +90,19 @@ Public NotInheritable Class RecordStore
                 SaveRecord = True
 
             ElseIf bytAddMod = 2 Then
-                Dim objDS As DataSet = New DataSet
                 Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.BasePath)
                 Dim objCommand As OleDbCommand
                 Dim strSql As String = _
-                    StringResolver.GetString(-538491454) & strValue1 & _
-                    StringResolver.GetString(-538491423) & strValue2 & _
-                    StringResolver.GetString(-538491395) & strValue3 & _
-                    StringResolver.GetString(-538491512) & strValue4 & _
-                    StringResolver.GetString(-538491496) & strValue5 & _
-                    StringResolver.GetString(-538491477) & strValue6 & _
-                    StringResolver.GetString(-538491464) & strValue7 & _
-                    StringResolver.GetString(-538491561) & strValue9 & _
-                    StringResolver.GetString(-538491548) & strValue8 & _
-                    StringResolver.GetString(-538491531) & intIdPeriode
+                    StringResolver.GetString(-538491454) & strFirstName & _
+                    StringResolver.GetString(-538491423) & strLastName & _
+                    StringResolver.GetString(-538491395) & strAddress & _
+                    StringResolver.GetString(-538491512) & strCity & _
+                    StringResolver.GetString(-538491496) & strPinCode & _
+                    StringResolver.GetString(-538491477) & strState & _
+                    StringResolver.GetString(-538491464) & strPhoneNo & _
+                    StringResolver.GetString(-538491561) & strNotes & _
+                    StringResolver.GetString(-538491548) & strEmail & _
+                    StringResolver.GetString(-538491531) & intPartyId
 
 
                 objCommand = New OleDbCommand(strSql, objConnect)
@@ -118,12 +116,11 @@ Public NotInheritable Class RecordStore
                 SaveRecord = True
 
             ElseIf bytAddMod = 3 Then
-                Dim objDS As DataSet = New DataSet
                 Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.BasePath)
-                Dim objCommand As OleDbCommand = New OleDbCommand
+                Dim objCommand As OleDbCommand
 
                 Dim strSql As String = _
-                    StringResolver.GetString(-538491645) & intIdPeriode
+                    StringResolver.GetString(-538491645) & intPartyId
 
                 objCommand = New OleDbCommand(strSql, objConnect)
 

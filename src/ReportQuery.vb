@@ -4,18 +4,18 @@ Public NotInheritable Class ReportQuery
 
     ''' -----------------------------------------------------------------------------
     ''' <summary>
-    ''' Retrieves the tasks within a date range.
+    ''' Retrieves the tasks due within a date range.
     ''' </summary>
-    ''' <param name="intIdPeriode">Period ID</param>
-    ''' <param name="intIdTache">Task ID.</param>
-    ''' <param name="dtmDateDebut">Start date of the range.</param>
-    ''' <param name="dtmDateFin">End date of the range.</param>
+    ''' <param name="intClientId">Client ID, or 0 for every client.</param>
+    ''' <param name="intStaffId">Staff ID, or 0 for every staff member.</param>
+    ''' <param name="dtmFromDate">Start date of the range.</param>
+    ''' <param name="dtmToDate">End date of the range.</param>
     ''' <returns>A <c>DataTable</c> of tasks.</returns>
     ''' -----------------------------------------------------------------------------
-    Public Function QueryRecordsInRange(ByVal intIdPeriode As Integer, _
-                                        ByVal intIdTache As Integer, _
-                                        ByVal dtmDateDebut As DateTime, _
-                                        ByVal dtmDateFin As DateTime) As DataTable
+    Public Function QueryRecordsInRange(ByVal intClientId As Integer, _
+                                        ByVal intStaffId As Integer, _
+                                        ByVal dtmFromDate As DateTime, _
+                                        ByVal dtmToDate As DateTime) As DataTable
         Dim objCommand As OleDbCommand
         Dim objConnect As OleDbConnection
         Dim objDAdapter As OleDbDataAdapter
@@ -26,10 +26,10 @@ Public NotInheritable Class ReportQuery
         objCommand = _
             New OleDbCommand(strSql, objConnect)
 
-        objCommand.Parameters.AddWithValue(StringResolver.GetString(-538491711), dtmDateDebut)
-        objCommand.Parameters.AddWithValue(StringResolver.GetString(-538491683), dtmDateFin)
-        objCommand.Parameters.AddWithValue(StringResolver.GetString(-538491669), intIdPeriode)
-        objCommand.Parameters.AddWithValue(StringResolver.GetString(-538491769), intIdTache)
+        objCommand.Parameters.AddWithValue(StringResolver.GetString(-538491711), dtmFromDate)
+        objCommand.Parameters.AddWithValue(StringResolver.GetString(-538491683), dtmToDate)
+        objCommand.Parameters.AddWithValue(StringResolver.GetString(-538491669), intClientId)
+        objCommand.Parameters.AddWithValue(StringResolver.GetString(-538491769), intStaffId)
         objDAdapter = New OleDbDataAdapter(objCommand)
         objDAdapter.Fill(objDS, StringResolver.GetString(-538491758))
         objDAdapter.Dispose()
@@ -38,18 +38,18 @@ Public NotInheritable Class ReportQuery
     End Function
     ''' -----------------------------------------------------------------------------
     ''' <summary>
-    ''' Retrieves the tasks within a date range.
+    ''' Retrieves the completed tasks within a date range.
     ''' </summary>
-    ''' <param name="intIdPeriode">Period ID</param>
-    ''' <param name="intIdTache">Task ID.</param>
-    ''' <param name="dtmDateDebut">Start date of the range.</param>
-    ''' <param name="dtmDateFin">End date of the range.</param>
+    ''' <param name="intClientId">Client ID, or 0 for every client.</param>
+    ''' <param name="intStaffId">Staff ID, or 0 for every staff member.</param>
+    ''' <param name="dtmFromDate">Start date of the range.</param>
+    ''' <param name="dtmToDate">End date of the range.</param>
     ''' <returns>A <c>DataTable</c> of tasks.</returns>
     ''' -----------------------------------------------------------------------------
-    Public Function QueryHistoryInRange(ByVal intIdPeriode As Integer, _
-                                        ByVal intIdTache As Integer, _
-                                        ByVal dtmDateDebut As DateTime, _
-                                        ByVal dtmDateFin As DateTime) As DataTable
+    Public Function QueryHistoryInRange(ByVal intClientId As Integer, _
+                                        ByVal intStaffId As Integer, _
+                                        ByVal dtmFromDate As DateTime, _
+                                        ByVal dtmToDate As DateTime) As DataTable
         Dim objCommand As OleDbCommand
         Dim objConnect As OleDbConnection
         Dim objDAdapter As OleDbDataAdapter
@@ -60,10 +60,10 @@ Public NotInheritable Class ReportQuery
         objCommand = _
             New OleDbCommand(strSql, objConnect)
 
-        objCommand.Parameters.AddWithValue(StringResolver.GetString(-538491711), dtmDateDebut)
-        objCommand.Parameters.AddWithValue(StringResolver.GetString(-538491683), dtmDateFin)
-        objCommand.Parameters.AddWithValue(StringResolver.GetString(-538491669), intIdPeriode)
-        objCommand.Parameters.AddWithValue(StringResolver.GetString(-538491769), intIdTache)
+        objCommand.Parameters.AddWithValue(StringResolver.GetString(-538491711), dtmFromDate)
+        objCommand.Parameters.AddWithValue(StringResolver.GetString(-538491683), dtmToDate)
+        objCommand.Parameters.AddWithValue(StringResolver.GetString(-538491669), intClientId)
+        objCommand.Parameters.AddWithValue(StringResolver.GetString(-538491769), intStaffId)
         objDAdapter = New OleDbDataAdapter(objCommand)
         objDAdapter.Fill(objDS, StringResolver.GetString(-538491831))
         objDAdapter.Dispose()
