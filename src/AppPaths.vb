@@ -1,3 +1,3 @@
 Module AppPaths
-    Public BasePath As String = "" & Application.StartupPath & "\"
+    Public ConnectionString As String = "" & Application.StartupPath & "\"
 End Module

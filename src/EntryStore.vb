@@ -5,7 +5,7 @@ Public NotInheritable Class EntryStore
         Dim objDAdapter As OleDbDataAdapter
         Dim objDS As DataSet = New DataSet
         Dim strSql As String = StringResolver.GetString(-538490022)
-        Dim objConnect As New OleDbConnection(AppPaths.BasePath)
+        Dim objConnect As New OleDbConnection(AppPaths.ConnectionString)
 
         objDAdapter = New OleDbDataAdapter(strSql, objConnect)
         objDAdapter.Fill(objDS, StringResolver.GetString(-538484219))
@@ -18,7 +18,7 @@ Public NotInheritable Class EntryStore
         Dim objDAdapter As OleDbDataAdapter
         Dim objDS As DataSet = New DataSet
         Dim strSql As String = StringResolver.GetString(-538490098) & intTaskId
-        Dim objConnect As New OleDbConnection(AppPaths.BasePath)
+        Dim objConnect As New OleDbConnection(AppPaths.ConnectionString)
 
         objDAdapter = New OleDbDataAdapter(strSql, objConnect)
         objDAdapter.Fill(objDS, StringResolver.GetString(-538484219))
@@ -31,7 +31,7 @@ Public NotInheritable Class EntryStore
         Dim objDAdapter As OleDbDataAdapter
         Dim objDS As DataSet = New DataSet
         Dim strSql As String = StringResolver.GetString(-538490057)
-        Dim objConnect As New OleDbConnection(AppPaths.BasePath)
+        Dim objConnect As New OleDbConnection(AppPaths.ConnectionString)
 
         objDAdapter = New OleDbDataAdapter(strSql, objConnect)
         objDAdapter.Fill(objDS, StringResolver.GetString(-538484219))
@@ -54,7 +54,7 @@ Public NotInheritable Class EntryStore
             If bytAddMod = 1 Then
 
 
-                Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.BasePath)
+                Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.ConnectionString)
                 Dim objCommand As OleDbCommand
                 Dim strSql As String = _
                     StringResolver.GetString(-538490167) & strName & _
@@ -76,7 +76,7 @@ Public NotInheritable Class EntryStore
                 SaveEntry = True
 
             ElseIf bytAddMod = 2 Then
-                Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.BasePath)
+                Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.ConnectionString)
                 Dim objCommand As OleDbCommand
                 Dim strSql As String = _
                     StringResolver.GetString(-538490186) & strName & _
@@ -99,7 +99,7 @@ Public NotInheritable Class EntryStore
                 SaveEntry = True
 
             ElseIf bytAddMod = 3 Then
-                Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.BasePath)
+                Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.ConnectionString)
                 Dim objCommand As OleDbCommand
                 Dim strSql As String = _
                     StringResolver.GetString(-538490328) & _

@@ -11,7 +11,7 @@ Public NotInheritable Class RecordStore
         Dim objDAdapter As OleDbDataAdapter
         Dim objDS As DataSet = New DataSet
         Dim strSql As String = StringResolver.GetString(-538491183)
-        Dim objConnect As New OleDbConnection(AppPaths.BasePath)
+        Dim objConnect As New OleDbConnection(AppPaths.ConnectionString)
 
         objDAdapter = New OleDbDataAdapter(strSql, objConnect)
         objDAdapter.Fill(objDS, StringResolver.GetString(-538491230))
@@ -31,7 +31,7 @@ Public NotInheritable Class RecordStore
         Dim objDAdapter As OleDbDataAdapter
         Dim objDS As DataSet = New DataSet
         Dim strSql As String = StringResolver.GetString(-538491210)
-        Dim objConnect As New OleDbConnection(AppPaths.BasePath)
+        Dim objConnect As New OleDbConnection(AppPaths.ConnectionString)
 
         objDAdapter = New OleDbDataAdapter(strSql, objConnect)
         objDAdapter.Fill(objDS, StringResolver.GetString(-538491230))
@@ -65,7 +65,7 @@ Public NotInheritable Class RecordStore
             If bytAddMod = 1 Then
 
 
-                Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.BasePath)
+                Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.ConnectionString)
                 Dim objCommand As OleDbCommand
                 Dim strSql As String = _
                     StringResolver.GetString(-538491305) & strFirstName & _
@@ -90,7 +90,7 @@ Public NotInheritable Class RecordStore
                 SaveRecord = True
 
             ElseIf bytAddMod = 2 Then
-                Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.BasePath)
+                Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.ConnectionString)
                 Dim objCommand As OleDbCommand
                 Dim strSql As String = _
                     StringResolver.GetString(-538491454) & strFirstName & _
@@ -116,7 +116,7 @@ Public NotInheritable Class RecordStore
                 SaveRecord = True
 
             ElseIf bytAddMod = 3 Then
-                Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.BasePath)
+                Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.ConnectionString)
                 Dim objCommand As OleDbCommand
 
                 Dim strSql As String = _

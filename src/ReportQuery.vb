@@ -22,7 +22,7 @@ Public NotInheritable Class ReportQuery
         Dim objDS As DataSet = New DataSet
         Dim strSql As String = StringResolver.GetString(-538491615)
 
-        objConnect = New OleDbConnection(AppPaths.BasePath)
+        objConnect = New OleDbConnection(AppPaths.ConnectionString)
         objCommand = _
             New OleDbCommand(strSql, objConnect)
 
@@ -56,7 +56,7 @@ Public NotInheritable Class ReportQuery
         Dim objDS As DataSet = New DataSet
         Dim strSql As String = StringResolver.GetString(-538491733)
 
-        objConnect = New OleDbConnection(AppPaths.BasePath)
+        objConnect = New OleDbConnection(AppPaths.ConnectionString)
         objCommand = _
             New OleDbCommand(strSql, objConnect)
 

@@ -13,7 +13,7 @@ Public NotInheritable Class SlotScheduler
         Dim objDAdapter As OleDbDataAdapter
         Dim objDS As DataSet = New DataSet
         Dim strSql As String = StringResolver.GetString(-538492608) & intClientId
-        Dim objConnect As New OleDbConnection(AppPaths.BasePath)
+        Dim objConnect As New OleDbConnection(AppPaths.ConnectionString)
 
         objDAdapter = New OleDbDataAdapter(strSql, objConnect)
         objDAdapter.Fill(objDS, StringResolver.GetString(-538492557))
@@ -39,7 +39,7 @@ Public NotInheritable Class SlotScheduler
                                  StringResolver.GetString(-538492629)) & _
                                  intClientId
 
-        Dim objConnect As New OleDbConnection(AppPaths.BasePath)
+        Dim objConnect As New OleDbConnection(AppPaths.ConnectionString)
 
         objDAdapter = New OleDbDataAdapter(strSql, objConnect)
         objDAdapter.Fill(objDS, StringResolver.GetString(-538492613))
@@ -63,7 +63,7 @@ Public NotInheritable Class SlotScheduler
         Dim strSql As String = _
             StringResolver.GetString(-538492726) & intIdTache
 
-        objConnect = New OleDbConnection(AppPaths.BasePath)
+        objConnect = New OleDbConnection(AppPaths.ConnectionString)
         objDAdapter = New OleDbDataAdapter(strSql, objConnect)
         objDAdapter.Fill(objDS, StringResolver.GetString(-538484219))
         objDAdapter.Dispose()
@@ -93,7 +93,7 @@ Public NotInheritable Class SlotScheduler
             StringResolver.GetString(-538492769) & _
             intClientId
 
-        objConnect = New OleDbConnection(AppPaths.BasePath)
+        objConnect = New OleDbConnection(AppPaths.ConnectionString)
         objDAdapter = New OleDbDataAdapter(strSql, objConnect)
 
         objDAdapter.Fill(objDS, StringResolver.GetString(-538484219))
@@ -126,7 +126,7 @@ Public NotInheritable Class SlotScheduler
             dtmToVerify.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & _
             StringResolver.GetString(-538481111)
 
-        objConnect = New OleDbConnection(AppPaths.BasePath)
+        objConnect = New OleDbConnection(AppPaths.ConnectionString)
         objDAdapter = New OleDbDataAdapter(strSql, objConnect)
 
         objDAdapter.Fill(objDS, StringResolver.GetString(-538484219))
@@ -150,7 +150,7 @@ Public NotInheritable Class SlotScheduler
 
                 End If
 
-                Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.BasePath)
+                Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.ConnectionString)
                 Dim objCommand As OleDbCommand
                 Dim strSql As String = _
                     StringResolver.GetString(-538492905) & _
@@ -183,7 +183,7 @@ Public NotInheritable Class SlotScheduler
                     MsgBox(StringResolver.GetString(-538490903), MsgBoxStyle.Information)
                 End If
 
-                Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.BasePath)
+                Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.ConnectionString)
                 Dim objCommand As OleDbCommand
                 Dim strSql As String = _
                     StringResolver.GetString(-538490957) & _
@@ -204,7 +204,7 @@ Public NotInheritable Class SlotScheduler
                 SaveScheduleChange = True
 
             ElseIf bytAddMod = 3 Then
-                Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.BasePath)
+                Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.ConnectionString)
                 Dim objCommand As OleDbCommand
                 Dim strSql As String = _
                     StringResolver.GetString(-538491014) & _
@@ -436,7 +436,7 @@ Public NotInheritable Class SlotScheduler
     Private Sub AddTask(ByVal intIdTask As Integer, ByVal dtmDate As Date)
         Try
             If Not IsTaskAlreadyAdded(intIdTask, dtmDate) Then
-                Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.BasePath)
+                Dim objConnect As OleDbConnection = New OleDbConnection(AppPaths.ConnectionString)
                 Dim objCommand As OleDbCommand
                 Dim strSql As String = _
                     StringResolver.GetString(-538491111) & _
