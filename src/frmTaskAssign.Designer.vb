@@ -20,7 +20,7 @@ Partial Class frmTaskAssign
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmTaskAssign))
-        Me.GWTasks = New System.Windows.Forms.DataGridView()
+        Me.TasksGrid = New System.Windows.Forms.DataGridView()
         Me.AssignLinkColumn = New System.Windows.Forms.DataGridViewLinkColumn()
         Me.ClientLabel = New System.Windows.Forms.Label()
         Me.AssignedGrid = New System.Windows.Forms.DataGridView()
@@ -39,20 +39,20 @@ Partial Class frmTaskAssign
         Me.TaskNameColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DueDateColumn = New CalendarColumn()
         Me.ClientInput = New LookupBox()
-        CType(Me.GWTasks, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TasksGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.AssignedGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'GWTasks
+        'TasksGrid
         '
-        Me.GWTasks.AllowUserToAddRows = False
-        Me.GWTasks.AllowUserToDeleteRows = False
-        Me.GWTasks.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.GWTasks.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.AssignLinkColumn})
-        Me.GWTasks.Location = New System.Drawing.Point(3, 39)
-        Me.GWTasks.Name = "GWTasks"
-        Me.GWTasks.Size = New System.Drawing.Size(307, 426)
-        Me.GWTasks.TabIndex = 15
+        Me.TasksGrid.AllowUserToAddRows = False
+        Me.TasksGrid.AllowUserToDeleteRows = False
+        Me.TasksGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.TasksGrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.AssignLinkColumn})
+        Me.TasksGrid.Location = New System.Drawing.Point(3, 39)
+        Me.TasksGrid.Name = "TasksGrid"
+        Me.TasksGrid.Size = New System.Drawing.Size(307, 426)
+        Me.TasksGrid.TabIndex = 15
         '
         'AssignLinkColumn
         '
@@ -210,7 +210,7 @@ Partial Class frmTaskAssign
         Me.ClientSize = New System.Drawing.Size(829, 470)
         Me.Controls.Add(Me.AssignedGrid)
         Me.Controls.Add(Me.ClientLabel)
-        Me.Controls.Add(Me.GWTasks)
+        Me.Controls.Add(Me.TasksGrid)
         Me.Controls.Add(Me.ClientInput)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -218,13 +218,13 @@ Partial Class frmTaskAssign
         Me.Name = "frmTaskAssign"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Task Assignment >"
-        CType(Me.GWTasks, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TasksGrid, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.AssignedGrid, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents GWTasks As System.Windows.Forms.DataGridView
+    Friend WithEvents TasksGrid As System.Windows.Forms.DataGridView
     Friend WithEvents ClientLabel As System.Windows.Forms.Label
     Friend WithEvents AssignedGrid As System.Windows.Forms.DataGridView
     Friend WithEvents AssignLinkColumn As System.Windows.Forms.DataGridViewLinkColumn
