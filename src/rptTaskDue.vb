@@ -9,7 +9,7 @@ Public Class rptTaskDue
 
     End Sub
 
-    Private Sub LoadCoutries(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub rptTaskDue_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ClientLookup.SetSourcePath("ClientSource")
         StaffLookup.SetSourcePath("StaffSource")
 
