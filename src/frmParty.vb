@@ -32,7 +32,7 @@ Public Class frmParty
     ''' Flips every button, box and the list between browse and edit state, so calls must come in
     ''' pairs; the designer starts the form in browse state.
     ''' </summary>
-    Private Sub LoadTextBox()
+    Private Sub EnableControls()
         AddButton.Enabled = Not (AddButton.Enabled)
         EditButton.Enabled = Not (EditButton.Enabled)
         DeleteButton.Enabled = Not (DeleteButton.Enabled)
@@ -77,7 +77,7 @@ Public Class frmParty
 
 #Region "Control Events"
     Public Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddButton.Click
-        LoadTextBox()
+        EnableControls()
 
         FirstNameBox.Clear()
         LastNameBox.Clear()
@@ -119,7 +119,7 @@ Public Class frmParty
             ' correct the input or cancel.
             If objParty.SaveRecord(intMode, intPartyId, FirstNameBox.Text, LastNameBox.Text, AddressBox.Text, CityBox.Text, PinCodeBox.Text, StateBox.Text, PhoneBox.Text, EmailBox.Text, NotesBox.Text) Then
                 LoadList()
-                LoadTextBox()
+                EnableControls()
                 If intMode = 1 Then
                     ' After a successful add, the toggle above has returned to browse state and
                     ' this reopens a blank add, so several contacts can be entered in a row.
@@ -148,7 +148,7 @@ Public Class frmParty
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        LoadTextBox()
+        EnableControls()
         lstParty_Change(sender, e)
     End Sub
 
@@ -159,7 +159,7 @@ Public Class frmParty
             Exit Sub
         End If
 
-        LoadTextBox()
+        EnableControls()
         intMode = 2
         FirstNameBox.Focus()
     End Sub

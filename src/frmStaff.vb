@@ -15,7 +15,7 @@ Public Class frmStaff
     ''' Flips the buttons, the name box and the list between browse and edit state, so calls must
     ''' come in pairs; the designer starts the form in browse state.
     ''' </summary>
-    Private Sub LoadTextBox()
+    Private Sub EnableControls()
         AddButton.Enabled = Not (AddButton.Enabled)
         EditButton.Enabled = Not (EditButton.Enabled)
         DeleteButton.Enabled = Not (DeleteButton.Enabled)
@@ -34,7 +34,7 @@ Public Class frmStaff
 
 #Region "Control Events"
     Public Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddButton.Click
-        LoadTextBox()
+        EnableControls()
         NameBox.Clear()
         NameBox.Focus()
 
@@ -56,7 +56,7 @@ Public Class frmStaff
 
             If objStaff.SaveRecord(intMode, intStaffId, NameBox.Text) Then
                 LoadList()
-                LoadTextBox()
+                EnableControls()
                 If intMode = 1 Then
                     ' After an add the form reopens a blank add, as frmParty does.
                     btnAdd_Click(sender, e)
@@ -72,7 +72,7 @@ Public Class frmStaff
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        LoadTextBox()
+        EnableControls()
     End Sub
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditButton.Click
@@ -81,7 +81,7 @@ Public Class frmStaff
             Exit Sub
         End If
 
-        LoadTextBox()
+        EnableControls()
         intMode = 2
         NameBox.Focus()
     End Sub
