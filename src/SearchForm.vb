@@ -1,10 +1,10 @@
 Public NotInheritable Class SearchForm
-    Dim dvTasks As DataView
+    Dim dvSource As DataView
 
-    Public Sub New(ByVal dvTasks As DataView)
+    Public Sub New(ByVal dvSource As DataView)
         MyBase.New()
         Me.InitializeComponent()
-        Me.dvTasks = dvTasks
+        Me.dvSource = dvSource
     End Sub
 
     Public Function GetSelectedValue() As String
@@ -15,7 +15,7 @@ Public NotInheritable Class SearchForm
 
     Private Sub SearchForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Try
-            ResultsGrid.DataSource = dvTasks
+            ResultsGrid.DataSource = dvSource
             ColumnLabel.Text = ResultsGrid.Columns(1).Name
             For Each col As DataGridViewColumn In ResultsGrid.Columns
                 If col.Name.ToUpper().EndsWith("") Then
@@ -29,11 +29,11 @@ Public NotInheritable Class SearchForm
     End Sub
 
     Private Sub SearchBox_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles SearchBox.KeyDown
-        If e.KeyValue = 40 Then
+        If e.KeyValue = Keys.Down Then
             ResultsGrid.Focus()
             SendKeys.Send("")
         End If
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             If ResultsGrid.SelectedRows.Count = 0 Then
                 MsgBox("", MsgBoxStyle.Information, "")
             Else
@@ -44,16 +44,16 @@ Public NotInheritable Class SearchForm
 
     Private Sub SearchBox_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles SearchBox.TextChanged
         If SearchBox.Text = String.Empty Then
-            dvTasks.RowFilter = String.Empty
-        ElseIf dvTasks.Table.Columns(ColumnLabel.Text).DataType.ToString() = "" Then
-            dvTasks.RowFilter = ColumnLabel.Text & "" & SearchBox.Text.Replace("'", "''") & ""
+            dvSource.RowFilter = String.Empty
+        ElseIf dvSource.Table.Columns(ColumnLabel.Text).DataType.ToString() = "" Then
+            dvSource.RowFilter = ColumnLabel.Text & "" & SearchBox.Text.Replace("'", "''") & ""
         Else
-            dvTasks.RowFilter = ColumnLabel.Text & "" & CStr(Val(SearchBox.Text))
+            dvSource.RowFilter = ColumnLabel.Text & "" & CStr(Val(SearchBox.Text))
         End If
     End Sub
 
     Private Sub ResultsGrid_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles ResultsGrid.KeyDown
-        If e.KeyValue = 13 Then
+        If e.KeyValue = Keys.Enter Then
             If ResultsGrid.SelectedRows.Count = 0 Then
                 MsgBox("", MsgBoxStyle.Information, "")
             Else
@@ -65,13 +65,13 @@ Public NotInheritable Class SearchForm
 
     Private Sub ResultsGrid_ColumnHeaderMouseClick(ByVal sender As Object, ByVal e As DataGridViewCellMouseEventArgs) Handles ResultsGrid.ColumnHeaderMouseClick
         If e.Button = MouseButtons.Right Then
-            ColumnLabel.Text = dvTasks.Table.Columns(e.ColumnIndex).ColumnName
+            ColumnLabel.Text = dvSource.Table.Columns(e.ColumnIndex).ColumnName
             ShowFilterInput()
         End If
     End Sub
 
     Private Sub ShowFilterInput()
-        If dvTasks.Table.Columns(ColumnLabel.Text).DataType.ToString() = "" Then
+        If dvSource.Table.Columns(ColumnLabel.Text).DataType.ToString() = "" Then
             SearchBox.Visible = False
             DateFilter.Visible = True
             DateFilter.Left = ColumnLabel.Width + ColumnLabel.Left + 10
@@ -83,10 +83,10 @@ Public NotInheritable Class SearchForm
     End Sub
 
     Private Sub DateFilter_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles DateFilter.ValueChanged
-        dvTasks.RowFilter = ColumnLabel.Text & "" & Format(DateFilter.Value, "") & ""
+        dvSource.RowFilter = ColumnLabel.Text & "" & Format(DateFilter.Value, "") & ""
     End Sub
 
     Private Sub ClearLink_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles ClearLink.LinkClicked
-        dvTasks.RowFilter = String.Empty
+        dvSource.RowFilter = String.Empty
     End Sub
 End Class
