@@ -65,22 +65,22 @@ Public Class frmTasks
         Select Case TasksListBox.SelectedItem("DeadlineType")
             'weekly tab
             Case 1
-                WeeklySunRadio.Checked = If(TasksListBox.SelectedItem("Weekday") = 0, True, False)
-                WeeklyMonRadio.Checked = If(TasksListBox.SelectedItem("Weekday") = 1, True, False)
-                WeeklyTueRadio.Checked = If(TasksListBox.SelectedItem("Weekday") = 2, True, False)
-                WeeklyWedRadio.Checked = If(TasksListBox.SelectedItem("Weekday") = 3, True, False)
-                WeeklyThuRadio.Checked = If(TasksListBox.SelectedItem("Weekday") = 4, True, False)
-                WeeklyFriRadio.Checked = If(TasksListBox.SelectedItem("Weekday") = 5, True, False)
-                WeeklySatRadio.Checked = If(TasksListBox.SelectedItem("Weekday") = 6, True, False)
+                WeeklySunRadio.Checked = (TasksListBox.SelectedItem("Weekday") = 0)
+                WeeklyMonRadio.Checked = (TasksListBox.SelectedItem("Weekday") = 1)
+                WeeklyTueRadio.Checked = (TasksListBox.SelectedItem("Weekday") = 2)
+                WeeklyWedRadio.Checked = (TasksListBox.SelectedItem("Weekday") = 3)
+                WeeklyThuRadio.Checked = (TasksListBox.SelectedItem("Weekday") = 4)
+                WeeklyFriRadio.Checked = (TasksListBox.SelectedItem("Weekday") = 5)
+                WeeklySatRadio.Checked = (TasksListBox.SelectedItem("Weekday") = 6)
                 'biweekly tab
             Case 2
-                BiWeeklySunRadio.Checked = If(TasksListBox.SelectedItem("Weekday") = 0, True, False)
-                BiWeeklyMonRadio.Checked = If(TasksListBox.SelectedItem("Weekday") = 1, True, False)
-                BiWeeklyTueRadio.Checked = If(TasksListBox.SelectedItem("Weekday") = 2, True, False)
-                BiWeeklyWedRadio.Checked = If(TasksListBox.SelectedItem("Weekday") = 3, True, False)
-                BiWeeklyThuRadio.Checked = If(TasksListBox.SelectedItem("Weekday") = 4, True, False)
-                BiWeeklyFriRadio.Checked = If(TasksListBox.SelectedItem("Weekday") = 5, True, False)
-                BiWeeklySatRadio.Checked = If(TasksListBox.SelectedItem("Weekday") = 6, True, False)
+                BiWeeklySunRadio.Checked = (TasksListBox.SelectedItem("Weekday") = 0)
+                BiWeeklyMonRadio.Checked = (TasksListBox.SelectedItem("Weekday") = 1)
+                BiWeeklyTueRadio.Checked = (TasksListBox.SelectedItem("Weekday") = 2)
+                BiWeeklyWedRadio.Checked = (TasksListBox.SelectedItem("Weekday") = 3)
+                BiWeeklyThuRadio.Checked = (TasksListBox.SelectedItem("Weekday") = 4)
+                BiWeeklyFriRadio.Checked = (TasksListBox.SelectedItem("Weekday") = 5)
+                BiWeeklySatRadio.Checked = (TasksListBox.SelectedItem("Weekday") = 6)
                 'semi-monthly tab
             Case 3
                 ' For types 3 to 6 the "Weekday" column holds a day of the month. "SemiMonthDay2"
