@@ -29,9 +29,8 @@ Public Class frmTaskCompletion
 
     Private Sub TasksGrid_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TasksGrid.KeyDown
         Try
-            ' Index 4 is the "Completed on" column in the grid's column order, so Delete pressed
-            ' in any other column does nothing.
-            If e.KeyCode = Keys.Delete AndAlso Me.TasksGrid.CurrentCell.ColumnIndex = 4 AndAlso MsgBox("Are you sure you want to delete this task?", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo, "Confirm Delete") = MsgBoxResult.Yes Then
+            ' Delete pressed in any column other than "Completed on" does nothing.
+            If e.KeyCode = Keys.Delete AndAlso Me.TasksGrid.CurrentCell.ColumnIndex = Me.CompletionDateColumn.Index AndAlso MsgBox("Are you sure you want to delete this task?", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo, "Confirm Delete") = MsgBoxResult.Yes Then
                 ' Mode 3 is sent with today's date and empty comments.
                 _oAssignedTask.SaveByDate(3, CInt(Me.TasksGrid.Rows(Me.TasksGrid.CurrentCell.RowIndex).Cells("Id").Value), Today, String.Empty)
                 Call showTask(sender, e)
