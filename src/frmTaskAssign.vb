@@ -35,7 +35,7 @@ Public Class frmTaskAssign
             MsgBox(ex.Message, MsgBoxStyle.Information)
         End Try
     End Sub
-    Private Sub GWTasks_CellMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles TasksGrid.CellMouseClick
+    Private Sub TasksGrid_CellMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles TasksGrid.CellMouseClick
         Try
             ' Both grids act only on the link in column 0, and only once a client is chosen, since
             ' client Id 0 means none is selected.
